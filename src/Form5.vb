@@ -27,6 +27,14 @@ Public Class Form5
         End If
     End Sub
 
+    ' The protection text an item has once its protection is off, as the Disable button writes
+    ' it; any other value comes back as it came.
+    Public Function getstatus(ByVal status As String) As String
+        If status = "Hide" Then Return "UnHide"
+        If status = "Read Only" Then Return "Normal"
+        Return status
+    End Function
+
     Private Sub AboutDralanixFolderLockerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutDralanixFolderLockerToolStripMenuItem.Click
         Form2.ShowDialog()
     End Sub
@@ -83,6 +91,19 @@ Public Class Form5
     End Sub
 
     Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The list is read before the password block: Me.Close() there goes through
+        ' Form5_FormClosing, which rewrites the list file from ListView1.
+        If File.Exists(Listsave) Then
+            Dim r() As String = IO.File.ReadAllLines(Listsave)
+            For Each line As String In r
+                ' Each line gives the path before the first "#" and the protection text after it,
+                ' so a(1) needs at least one "#" in the line.
+                Dim a() As String = line.Split("#")
+                Dim lt As New ListViewItem(a(0))
+                lt.SubItems.Add(a(1))
+                ListView1.Items.Add(lt)
+            Next
+        End If
         Try
             ' An empty saved password shows the list directly; otherwise LoginForm1 runs modally
             ' first.
@@ -96,17 +117,6 @@ Public Class Form5
         Catch ex As Exception
 
         End Try
-        If File.Exists(Listsave) Then
-            Dim r() As String = IO.File.ReadAllLines(Listsave)
-            For Each line As String In r
-                ' Each line gives the path before the first "#" and the protection text after it,
-                ' so a(1) needs at least one "#" in the line.
-                Dim a() As String = line.Split("#")
-                Dim lt As New ListViewItem(a(0))
-                lt.SubItems.Add(a(1))
-                ListView1.Items.Add(lt)
-            Next
-        End If
     End Sub
 
     Private Sub Form5_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
