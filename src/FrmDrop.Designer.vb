@@ -46,7 +46,7 @@ Partial Class FrmDrop
         'ReadOnlyButton
         '
         Me.ReadOnlyButton.AutoSize = True
-        Me.ReadOnlyButton.Location = New System.Drawing.Point(100, 45)
+        Me.ReadOnlyButton.Location = New System.Drawing.Point(130, 45)
         Me.ReadOnlyButton.Name = "ReadOnlyButton"
         Me.ReadOnlyButton.TabIndex = 2
         Me.ReadOnlyButton.Text = "Read Only"
@@ -70,8 +70,7 @@ Partial Class FrmDrop
         'FrmDrop
         '
         Me.AcceptButton = Me.OK
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.CancelButton = Me.Cancel
         Me.ClientSize = New System.Drawing.Size(405, 115)
         Me.Controls.Add(Me.TextBox1)
