@@ -45,12 +45,12 @@ Public Class Form5
 
     Private Sub ListView1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListView1.KeyDown
         If e.KeyCode = Keys.Delete AndAlso ListView1.SelectedItems.Count > 0 Then
-            Dim c As MsgBoxResult = MsgBox("Are You Sure You Want To Remove The Selected Item(s) From The List?", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, "Remove Item(s) Form The Lest")
+            Dim c As MsgBoxResult = MsgBox("Are You Sure You Want To Remove The Selected Item(s) From The List?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Remove Item(s) Form The Lest")
             If c = MsgBoxResult.Yes Then
                 For Each line As ListViewItem In ListView1.SelectedItems
                     ' Attributes go back to Normal before the entry leaves the list, so a removed
-                    ' item is not left hidden or read-only.
-                    File.SetAttributes(line.Text, FileAttributes.Normal)
+                    ' item is not left hidden or read-only; a path that is gone just leaves the list.
+                    If File.Exists(line.Text) Or Directory.Exists(line.Text) Then File.SetAttributes(line.Text, FileAttributes.Normal)
                     ListView1.Items.Remove(line)
                 Next
 
@@ -120,10 +120,10 @@ Public Class Form5
     End Sub
 
     Private Sub Form5_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        ' Cancelling keeps the form and its list alive, so closing only hides it to the
-        ' notification area. The End statements in the Exit handlers are the way out of the
-        ' program.
-        e.Cancel = True
+        ' Cancelling a user's close keeps the form and its list alive, so closing only hides it to
+        ' the notification area; a logoff or shutdown is let through. The End statements in the
+        ' Exit handlers are the way out of the program.
+        e.Cancel = e.CloseReason = CloseReason.UserClosing
         Me.Hide()
         NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
         NotifyIcon1.BalloonTipTitle = "LorleTia"
@@ -133,8 +133,7 @@ Public Class Form5
         ' ms asked for.
         NotifyIcon1.ShowBalloonTip(1)
         ' The whole list is rewritten on each close, one "path#protection" line per item, which is
-        ' the layout Form5_Load splits on "#". End stops the process without raising FormClosing,
-        ' so leaving through Exit does not save.
+        ' the layout Form5_Load splits on "#". The Exit handlers close before End, so they save too.
         Dim SW As New StreamWriter(Listsave)
         For Each i As ListViewItem In ListView1.Items
             SW.WriteLine(i.Text + "#" + i.SubItems(1).Text)
@@ -143,6 +142,8 @@ Public Class Form5
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+        NotifyIcon1.Visible = False
         End
     End Sub
 
@@ -152,11 +153,11 @@ Public Class Form5
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Remove.Click
 
-        Dim c As MsgBoxResult = MsgBox("Are You Sure You Want To Remove The Selected Item(s) From The List?", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, "Remove Item(s) Form The Lest")
+        Dim c As MsgBoxResult = MsgBox("Are You Sure You Want To Remove The Selected Item(s) From The List?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Remove Item(s) Form The Lest")
         If c = MsgBoxResult.Yes Then
             For Each line As ListViewItem In ListView1.SelectedItems
                 ' As with the Delete key, attributes are reset before the entry is removed.
-                File.SetAttributes(line.Text, FileAttributes.Normal)
+                If File.Exists(line.Text) Or Directory.Exists(line.Text) Then File.SetAttributes(line.Text, FileAttributes.Normal)
                 ListView1.Items.Remove(line)
             Next
 
@@ -172,6 +173,8 @@ Public Class Form5
     End Sub
 
     Private Sub ExitToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem1.Click
+        Me.Close()
+        NotifyIcon1.Visible = False
         End
     End Sub
 
@@ -229,7 +232,7 @@ Public Class Form5
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.ToString)
         End Try
 
     End Sub
@@ -277,9 +280,12 @@ Public Class Form5
 
             For Each file As String In FileList
                 Dim type As String = My.Computer.FileSystem.GetFileInfo(file).Extension
-                Dim size As String = My.Computer.FileSystem.GetFileInfo(file).Length
-                size = size / 1024
-                Dim dSize As Decimal = Math.Round(CDec(size), 2, MidpointRounding.AwayFromZero)
+                ' A folder has no length to read.
+                If Not Directory.Exists(file) Then
+                    Dim size As String = My.Computer.FileSystem.GetFileInfo(file).Length
+                    size = size / 1024
+                    Dim dSize As Decimal = Math.Round(CDec(size), 2, MidpointRounding.AwayFromZero)
+                End If
                 ' FrmDrop opens modally once per dropped path, so the next file waits until that
                 ' dialog is closed.
                 FrmDrop.TextBox1.Text = file

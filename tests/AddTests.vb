@@ -33,8 +33,8 @@ Public Class AddTests
     End Sub
 
     <Fact>
-    Public Sub DroppedFilesGoThroughFrmDropOneByOne()
-        Dim a = NewFile("a"), b = NewFile("b")
+    Public Sub DroppedFilesAndFoldersGoThroughFrmDropOneByOne()
+        Dim a = NewFile("a"), b = Directory.CreateDirectory("b").FullName
         Dim f = Start()
         Dim seen As New List(Of String)
         Dim answer As Action(Of Form) = Nothing

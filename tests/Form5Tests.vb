@@ -16,14 +16,15 @@ Public Class Form5Tests
     <Fact>
     Public Sub RemoveAsksThenResetsAndDropsTheRows()
         Dim a = NewFile("a"), b = NewFile("b")
-        Dim f = Start(a & "#Read Only", b & "#Hide")
+        Dim f = Start(a & "#Read Only", b & "#Hide", Path.Combine(Environment.CurrentDirectory, "gone") & "#Hide")
         File.SetAttributes(a, FileAttributes.ReadOnly)
-        f.ListView1.Items(0).Selected = True
-        f.ListView1.Items(1).Selected = True
+        For Each i As ListViewItem In f.ListView1.Items
+            i.Selected = True
+        Next
 
         WhenShown("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.No)
         f.Remove.PerformClick()
-        Assert.Equal(2, f.ListView1.Items.Count)
+        Assert.Equal(3, f.ListView1.Items.Count)
         Assert.True(New FileInfo(a).IsReadOnly)
 
         WhenShown("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.Yes)
