@@ -39,11 +39,11 @@ Public Class Form5
         Form2.ShowDialog()
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Add.Click
+    Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Add.Click
         Form8.ShowDialog()
     End Sub
 
-    Private Sub ListView1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListView1.KeyDown
+    Private Sub ListView1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListView1.KeyDown
         If e.KeyCode = Keys.Delete AndAlso ListView1.SelectedItems.Count > 0 Then
             Dim c As MsgBoxResult = MsgBox("Are You Sure You Want To Remove The Selected Item(s) From The List?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Remove Item(s) Form The Lest")
             If c = MsgBoxResult.Yes Then
@@ -151,7 +151,7 @@ Public Class Form5
         Form4.Show()
     End Sub
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Remove.Click
+    Private Sub RemoveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Remove.Click
 
         Dim c As MsgBoxResult = MsgBox("Are You Sure You Want To Remove The Selected Item(s) From The List?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Remove Item(s) Form The Lest")
         If c = MsgBoxResult.Yes Then
@@ -187,7 +187,7 @@ Public Class Form5
         NotifyIcon1.ShowBalloonTip(1)
     End Sub
 
-    Private Sub ToolStripButton2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Disable.Click
+    Private Sub DisableButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Disable.Click
         Try
             If ListView1.SelectedItems(0).SubItems(1).Text = "Hide" Then
                 ' Setting Normal clears every attribute, read-only included, not only Hidden.
@@ -211,7 +211,7 @@ Public Class Form5
         End Try
     End Sub
 
-    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Enable.Click
+    Private Sub EnableButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Enable.Click
         Try
             If ListView1.SelectedItems(0).SubItems(1).Text = "UnHide" Then
                 ' SetAttributes replaces the whole set, so the item ends up with Hidden alone and
@@ -264,7 +264,7 @@ Public Class Form5
         Form8.ShowDialog()
     End Sub
 
-    Private Sub ChangePasswordToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangePasswordToolStripMenuItem.Click
+    Private Sub ChangePasswordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangePasswordToolStripMenuItem.Click
         Form6.ShowDialog()
     End Sub
 
@@ -272,7 +272,7 @@ Public Class Form5
         Process.Start("C:\Program Files (x86)\LorleTia\Check For Update.exe")
         Me.Close()
     End Sub
-    Private Sub listview1_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles ListView1.DragDrop
+    Private Sub ListView1_DragDrop(ByVal sender As Object, ByVal e As DragEventArgs) Handles ListView1.DragDrop
 
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
 
